@@ -229,23 +229,23 @@ Partial Public Class Form2
 
    
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         Form6.Show()
 
     End Sub
 
-    Private Sub def_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub def_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles def.TextChanged
         data3()
 
     End Sub
 
-    Private Sub autre_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub autre_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles autre.TextChanged
         data3()
 
     End Sub
 
-    Private Sub fam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fam.TextChanged
         data3()
 
     End Sub
@@ -329,7 +329,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub nomf_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub nomf_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles nomf.KeyPress
         ' Backspace passes through unchanged; letters are uppercased only as typed, so pasted text
         ' keeps its case.
         If e.KeyChar <> Chr(8) Then
@@ -339,7 +339,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub pref_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub pref_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles pref.KeyPress
 
         If e.KeyChar <> Chr(8) Then
             If Char.IsLetter(e.KeyChar) = True Then
@@ -348,7 +348,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub noma_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub noma_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles noma.MouseClick
         ' Only a mouse click switches the layout; tabbing into the field does not. The switch
         ' stays after leaving the field.
         InputLanguage.CurrentInputLanguage = InputLanguage.FromCulture(New CultureInfo("ar-DZ"))
@@ -356,13 +356,13 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub prea_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub prea_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles prea.MouseClick
         InputLanguage.CurrentInputLanguage = InputLanguage.FromCulture(New CultureInfo("ar-DZ"))
 
     End Sub
 
 
-    Private Sub lieun_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lieun_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lieun.MouseClick
         InputLanguage.CurrentInputLanguage = InputLanguage.FromCulture(New CultureInfo("ar-DZ"))
 
 

@@ -6,21 +6,21 @@ Partial Public Class Form2
     ''' <summary>
     ''' Clicking the address box switches keyboard input to Arabic (Algeria).
     ''' </summary>
-    Private Sub adre_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub adre_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles adre.MouseClick
         InputLanguage.CurrentInputLanguage = InputLanguage.FromCulture(New System.Globalization.CultureInfo("ar-DZ"))
     End Sub
 
     ''' <summary>
     ''' Clicking this box switches keyboard input to French (France).
     ''' </summary>
-    Private Sub nomf_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub nomf_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles nomf.MouseClick
         InputLanguage.CurrentInputLanguage = InputLanguage.FromCulture(New System.Globalization.CultureInfo("fr-FR"))
     End Sub
 
     ''' <summary>
     ''' Clicking this box switches keyboard input to French (France).
     ''' </summary>
-    Private Sub pref_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub pref_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pref.MouseClick
         InputLanguage.CurrentInputLanguage = InputLanguage.FromCulture(New System.Globalization.CultureInfo("fr-FR"))
     End Sub
 
@@ -30,7 +30,7 @@ Partial Public Class Form2
     ''' user, check that the number is free, insert the row, copy the photo, store the number as the
     ''' counter, then propose the next number.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
 
         If (noma.Text = "") Or (prea.Text = "") Or (TextBox2.Text = "") Then
@@ -137,7 +137,7 @@ Partial Public Class Form2
 
                     ' File.Copy throws if this photo file already exists. The row is already
                     ' inserted at that point, but the counter update below does not run.
-                    File.Copy(patch.Text, Application.StartupPath + "\Photo\" & n.Text & ".jpg")
+                    File.Copy(patch.Text, Application.StartupPath + "\photo\" & n.Text & ".jpg")
 
                     cmd.Parameters.Clear()
                     ' There is no WHERE clause, so every row of tb3 takes the new number. The next
@@ -181,7 +181,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' The chosen path is kept in patch and copied only when the employee is saved.
     ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim OpenFileDialog1 As New OpenFileDialog()
         OpenFileDialog1.Filter = "image file|*.jpg"
         OpenFileDialog1.Title = "Select Picture"

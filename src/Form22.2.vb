@@ -171,8 +171,7 @@ Partial Public Class Form22
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' Image.FromFile keeps its source file locked until the image is disposed. These images
-        ' are therefore released here, before the form closes and before Form7 loads a file.
+        ' The images are released here, before the form closes and before Form7 loads a file.
         If pic2.Image Is Nothing Then
         Else
             pic2.Image.Dispose()
@@ -188,8 +187,8 @@ Partial Public Class Form22
         ' Close does not end this handler, so the Form7 calls below still run.
         Me.Close()
         Form7.info()
-        ' Image.FromFile throws if photo\vide.jpg is missing from the startup folder.
-        Form7.PictureBox2.Image = Image.FromFile(Application.StartupPath & "\photo\vide.jpg")
+        ' ReadAllBytes throws if photo\vide.jpg is missing from the startup folder.
+        Form7.PictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath & "\photo\vide.jpg")))
         Form7.Show()
     End Sub
 

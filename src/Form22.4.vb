@@ -45,8 +45,7 @@ Partial Public Class Form22
         Else
             pic2.Image.Dispose()
         End If
-        ' Image.FromFile keeps its file locked until the image is disposed, so both images must be
-        ' released before the photo file below can be deleted.
+        ' Both images are released before the photo file below is replaced.
         If ImageA Is Nothing Then
         Else
             ImageA.Dispose()
@@ -161,8 +160,9 @@ Partial Public Class Form22
             pic2.Image.Dispose()
         End If
 
-        ' Throws if no photo file exists for n. The file stays locked while ImageA is in use.
-        ImageA = Image.FromFile(Application.StartupPath & "\photo\" & n.Text & ".jpg")
+        ' Throws if no photo file exists for n. The file is read into memory, so it is not held
+        ' open while ImageA is in use.
+        ImageA = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath & "\photo\" & n.Text & ".jpg")))
         pic2.Image = ImageA
         ' Button6 compares this path with patch3 to decide whether the photo was changed.
         patch2.Text = Application.StartupPath & "\photo\" & n.Text & ".jpg"

@@ -3,8 +3,14 @@ Imports System.Data.OleDb
 Public Class Form5
     Dim con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Jet OLEDB:Database Password=CHANGE_ME; Data Source=" & Application.StartupPath + "\paie.mdb")
     Dim dp2 As OleDbDataAdapter
+    ''' <summary>
+    ''' The division of the employee being edited: Form2's here, Form22's in Form55.
+    ''' </summary>
+    Protected Overridable Function division() As Integer
+        Return Val(Form2.ncho.Text)
+    End Function
     Public Sub data2()
-        If Val(Form2.ncho.Text) = 11 Or Val(Form2.ncho.Text) = 10 Then
+        If division() = 11 Or division() = 10 Then
             con.Open()
 
             ' Categories 10 and 11 read the expc table sorted by echalant; every other category
@@ -67,7 +73,7 @@ Public Class Form5
 
     Public a As Integer
     Public aaa As Integer
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Protected Overridable Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' ok stays empty until a row is clicked.
         If ok.Text = "" Then
             MsgBox("قم باختيار درجة الموظف  ", MsgBoxStyle.Information, "renvafen message ")

@@ -36,7 +36,7 @@ Public Class Form6
         postee.Text = DataGridView1.Item(2, e.RowIndex).Value
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Protected Overridable Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim ss As Integer
         If pos.Text = "" Then
             MsgBox("قم باختيار منصب الموظف  ", MsgBoxStyle.Information, "renvafen message ")

@@ -79,8 +79,8 @@ Public Class Form7
             Exit Sub
         End If
         Me.Hide()
-        ' Image.FromFile keeps the .jpg open until the image is disposed. Releasing it here frees
-        ' photo\<n>.jpg while this form is hidden.
+        ' The photo is read into memory, so photo\<n>.jpg is not held open; the image itself is
+        ' released here while this form is hidden.
         If PictureBox2.Image Is Nothing Then
         Else
             PictureBox2.Image.Dispose()
@@ -205,7 +205,7 @@ Public Class Form7
     End Sub
     ''' <summary>
     ''' Copies the clicked row into the labels by column position and loads photo\&lt;nemp&gt;.jpg
-    ''' from the startup folder. FromFile throws if that file does not exist.
+    ''' from the startup folder. ReadAllBytes throws if that file does not exist.
     ''' </summary>
     Private Sub DataGridView1_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
         ' A click on the column header row reports RowIndex -1, and there is no data row to read.
@@ -232,7 +232,7 @@ Public Class Form7
         monsb.Text = (DataGridView1.Item(39, e.RowIndex).Value * 100) / 9
         monss.Text = (DataGridView1.Item(39, e.RowIndex).Value)
         '-----------------------------------lecture du photo
-        PictureBox2.Image = System.Drawing.Image.FromFile(Application.StartupPath + "\photo\" + nemp.Text + ".jpg")
+        PictureBox2.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath + "\photo\" + nemp.Text + ".jpg")))
 
     End Sub
 
@@ -492,7 +492,7 @@ Public Class Form7
             info()
             ' Replaces the deleted employee's photo with the photo\vide.jpg placeholder. That file
             ' must exist in the startup folder.
-            PictureBox2.Image = System.Drawing.Image.FromFile(Application.StartupPath + "\photo\vide.jpg")
+            PictureBox2.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath + "\photo\vide.jpg")))
         Else
             Exit Sub
         End If
