@@ -36,6 +36,9 @@ Partial Public Class Form22
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         pic2.Image.Dispose()
+        ' The box must not paint the disposed image while the message below is shown; form()
+        ' gives it the saved photo again.
+        pic2.Image = Nothing
         data3()
         Dim cmd As New OleDbCommand
         cmd.Connection = con

@@ -139,10 +139,20 @@ Namespace Global.System.Data.OleDb
             SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
         End Sub
 
+        ''' <summary>
+        ''' Fills the table from the select command; a closed connection is opened for the fill
+        ''' and closed again.
+        ''' </summary>
         Public Function Fill(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
-            Using adapter As New SqliteDataAdapter(SelectCommand.ToSqlite())
-                Return adapter.Fill(dataSet, srcTable)
-            End Using
+            Dim closed As Boolean = SelectCommand.Connection.State = ConnectionState.Closed
+            If closed Then SelectCommand.Connection.Open()
+            Try
+                Using adapter As New SqliteDataAdapter(SelectCommand.ToSqlite())
+                    Return adapter.Fill(dataSet, srcTable)
+                End Using
+            Finally
+                If closed Then SelectCommand.Connection.Close()
+            End Try
         End Function
     End Class
 

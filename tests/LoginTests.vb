@@ -4,9 +4,7 @@ Public Class LoginTests
     Public Sub RightPasswordOpensTheMainScreen()
         OnScreen(
             Sub()
-                Forms.Form1.Show()
-                Forms.Form1.pass.Text = "2013"
-                Forms.Form1.Button1.PerformClick()
+                LogIn()
                 Assert.False(Forms.Form1.Visible)
                 Assert.True(Forms.Form7.Visible)
             End Sub)

@@ -33,11 +33,15 @@ Public Module Screens
                 Dim answerer As New System.Windows.Forms.Timer With {.Interval = 20}
                 AddHandler answerer.Tick, AddressOf Answer
                 answerer.Start()
+                ' An exception in a handler that the message loop runs fails the test as well.
+                Dim unhandled As Threading.ThreadExceptionEventHandler = Sub(sender, e) If failure Is Nothing Then failure = ExceptionDispatchInfo.Capture(e.Exception)
+                AddHandler Application.ThreadException, unhandled
                 Try
                     test()
                 Catch ex As Exception
                     failure = ExceptionDispatchInfo.Capture(ex)
                 Finally
+                    RemoveHandler Application.ThreadException, unhandled
                     answerer.Dispose()
                     For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
                         form.Dispose()
@@ -121,11 +125,16 @@ Public Module Screens
         End Using
     End Sub
 
-    ''' <summary>Form7 shown after the login, with employee 1 clicked in its grid.</summary>
-    Public Sub SelectEmployee()
+    ''' <summary>Form7 shown after the login.</summary>
+    Public Sub LogIn()
         Forms.Form1.Show()
         Forms.Form1.pass.Text = "2013"
         Forms.Form1.Button1.PerformClick()
+    End Sub
+
+    ''' <summary>Form7 shown after the login, with employee 1 clicked in its grid.</summary>
+    Public Sub SelectEmployee()
+        LogIn()
         ClickRow(Forms.Form7.DataGridView1, 0)
     End Sub
 End Module

@@ -1,0 +1,41 @@
+Public Class EditEmployeeTests
+
+    <Fact>
+    Public Sub NewGradeAndEchelonAreSavedWithTheirPay()
+        OnScreen(
+            Sub()
+                StoreEmployee()
+                SelectEmployee()
+                Forms.Form7.Button6.PerformClick()
+                Dim form22 As Form22 = Forms.Form22
+                Assert.Equal("بن علي", form22.noma.Text)
+                form22.Button2.PerformClick()
+                ClickRow(Forms.Form44.DataGridView1, 2)
+                Forms.Form44.Button1.PerformClick()
+                form22.Button4.PerformClick()
+                ClickRow(Forms.Form55.DataGridView1, 5)
+                Forms.Form55.Button1.PerformClick()
+                Assert.Single(Answering(Sub() form22.Button6.PerformClick()))
+
+                Dim row As DataRow = Query("select * from tb1 where n=1").Rows(0)
+                Assert.Equal("متصرف", row("roteba"))
+                ' Base 26010 and echelon 5 (145 points, 6525) of category 13, with 25% of
+                ' administration allowance and the post's 2500 kept.
+                Assert.Equal({13, 5, 6525, 8133.75, 43168.75, 3885.3, 5284, 33999.45},
+                             {row("categorie"), row("exp"), row("expm"), row("monadm"), row("total"), row("ss"), row("impp"), row("ne")}.Select(Function(v) Math.Round(CDbl(v), 2)))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PickersAskForARowFirst()
+        OnScreen(
+            Sub()
+                For Each picker As Form In {Forms.Form44, Forms.Form55, Forms.Form66}
+                    picker.Show()
+                    Dim ok As Button = picker.Controls.OfType(Of Button)().Single()
+                    Assert.Single(Answering(Sub() ok.PerformClick()))
+                    Assert.True(picker.Visible)
+                Next
+            End Sub)
+    End Sub
+End Class
