@@ -85,9 +85,6 @@ Partial Public Class Form2
         sbtext.Text = "0,00"
         poss.Text = "لا شيء"
         poste.Text = "0,00"
-        autre.Text = "0,00"
-        fam.Text = "0,00"
-        def.Text = "0,00"
         exp.Text = "0,00"
         dara.Text = "0"
         p1.Text = "0"
@@ -110,5 +107,9 @@ Partial Public Class Form2
         mondoc.Text = "0,00"
         monact.Text = "0,00"
         joza.Text = "0,00"
+        ' Each of these reruns data3, so they come last, once what it reads is cleared.
+        autre.Text = "0,00"
+        fam.Text = "0,00"
+        def.Text = "0,00"
     End Sub
 End Class

@@ -60,7 +60,8 @@ Public Class Form4
         Form2.Label7.Text = DataGridView1.Item(3, srow).Value
         Form2.Label8.Text = DataGridView1.Item(4, srow).Value
         Form2.sbtext.Text = CDbl(DataGridView1.Item(5, srow).Value).ToString("##,##,###.00")
-        Form2.joza.Text = CDbl(DataGridView1.Item(6, srow).Value).ToString("##,##,###.00")
+        Dim joza As Double = DataGridView1.Item(6, srow).Value
+        Form2.joza.Text = If(joza = 0, "0,00", joza.ToString("##,##,###.00"))
         Form2.p1.Text = DataGridView1.Item(7, srow).Value
         Form2.p2.Text = DataGridView1.Item(8, srow).Value
         Form2.p3.Text = DataGridView1.Item(9, srow).Value

@@ -35,7 +35,7 @@ Public Class AddEmployeeTests
                              {row("sb"), row("exp"), row("expm"), row("postem"), row("monadm"), row("total"), row("ss"), row("impp"), row("ne"), row("bpri"), row("monpri")}.Select(Function(v) Math.Round(CDbl(v), 2)))
                 Assert.Equal(1L, Query("select n from tb3").Rows(0)(0))
                 Assert.True(IO.File.Exists(IO.Path.Combine(Application.StartupPath, "photo", "1.jpg")))
-                Assert.Equal({"2", ""}, {form2.n.Text, form2.noma.Text})
+                Assert.Equal({"2", "", "0,00", "0,00"}, {form2.n.Text, form2.noma.Text, form2.total.Text, form2.ne.Text})
             End Sub)
     End Sub
 
