@@ -104,9 +104,9 @@ Namespace Global.Microsoft.Reporting.WinForms
                 Dim left As Integer = Pixels(item, "Left"), top As Integer = Pixels(item, "Top")
                 Select Case item.Name.LocalName
                     Case "Textbox"
-                        AddLabel(TextOf(item, Nothing), New Rectangle(left, top, Pixels(item, "Width"), Pixels(item, "Height")), False)
+                        AddLabel(item, Nothing, New Rectangle(left, top, Pixels(item, "Width"), Pixels(item, "Height")))
                     Case "Image"
-                        Dim picture As New PictureBox With {.Bounds = New Rectangle(left, top, Pixels(item, "Width"), Pixels(item, "Height")), .SizeMode = PictureBoxSizeMode.Zoom}
+                        Dim picture As New PictureBox With {.Bounds = New Rectangle(left, top, Pixels(item, "Width"), Pixels(item, "Height")), .SizeMode = PictureBoxSizeMode.Zoom, .BorderStyle = BorderStyle.FixedSingle}
                         Dim file As String = Evaluate(item.Element(ns + "Value").Value, Nothing)
                         If LocalReport.EnableExternalImages AndAlso IO.File.Exists(file) Then
                             picture.Image = Image.FromStream(New MemoryStream(IO.File.ReadAllBytes(file)))
@@ -133,7 +133,7 @@ Namespace Global.Microsoft.Reporting.WinForms
                     Dim x As Integer = left
                     Dim cells As List(Of XElement) = row.Descendants(ns + "Textbox").ToList()
                     For c As Integer = 0 To cells.Count - 1
-                        AddLabel(TextOf(cells(c), dataRow), New Rectangle(x, top, widths(c), Pixels(row, "Height")), True)
+                        AddLabel(cells(c), dataRow, New Rectangle(x, top, widths(c), Pixels(row, "Height")))
                         x += widths(c)
                     Next
                     top += Pixels(row, "Height")
@@ -142,8 +142,20 @@ Namespace Global.Microsoft.Reporting.WinForms
             Next
         End Sub
 
-        Private Sub AddLabel(ByVal text As String, ByVal bounds As Rectangle, ByVal cell As Boolean)
-            Controls.Add(New Label With {.Text = text, .Bounds = bounds, .RightToLeft = RightToLeft.Yes, .BorderStyle = If(cell, BorderStyle.FixedSingle, BorderStyle.None)})
+        ''' <summary>A text box as a label, with its alignment, size, weight and border.</summary>
+        Private Sub AddLabel(ByVal textbox As XElement, ByVal dataRow As DataRow, ByVal bounds As Rectangle)
+            Dim ns As XNamespace = textbox.Name.Namespace
+            Dim size As String = CStr(textbox.Descendants(ns + "FontSize").FirstOrDefault())
+            Dim label As New Label With {.Text = TextOf(textbox, dataRow), .Bounds = bounds}
+            label.Font = New Font(label.Font.FontFamily, If(size Is Nothing, 10, Single.Parse(size.Replace("pt", ""), Globalization.CultureInfo.InvariantCulture)),
+                                  If(CStr(textbox.Descendants(ns + "FontWeight").FirstOrDefault()) = "Bold", FontStyle.Bold, FontStyle.Regular))
+            Select Case CStr(textbox.Descendants(ns + "TextAlign").FirstOrDefault())
+                Case "Center" : label.TextAlign = ContentAlignment.MiddleCenter
+                Case "Left" : label.TextAlign = ContentAlignment.MiddleLeft
+                Case Else : label.TextAlign = ContentAlignment.MiddleRight
+            End Select
+            If textbox.Descendants(ns + "Border").Any() Then label.BorderStyle = BorderStyle.FixedSingle
+            Controls.Add(label)
         End Sub
 
         ''' <summary>The text box's runs, each evaluated, one line a paragraph.</summary>

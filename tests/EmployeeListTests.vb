@@ -15,6 +15,32 @@ Public Class EmployeeListTests
     End Sub
 
     <Fact>
+    Public Sub SearchKeepsTheSurnamesThatStartWithTheText()
+        OnScreen(
+            Sub()
+                StoreEmployee()
+                LogIn()
+                Forms.Form7.TextBox1.Text = "بن"
+                Assert.Equal(1, Forms.Form7.DataGridView1.Rows.Count)
+                Forms.Form7.TextBox1.Text = "علي"
+                Assert.Equal(0, Forms.Form7.DataGridView1.Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeletedEmployeeLeavesTheListAndThePhoto()
+        OnScreen(
+            Sub()
+                StoreEmployee()
+                SelectEmployee()
+                Assert.Equal(2, Answering(Sub() Forms.Form7.Button11.PerformClick(), DialogResult.Yes, DialogResult.OK).Count)
+                Assert.Equal(0, Query("select * from tb1").Rows.Count)
+                Assert.Equal(0, Forms.Form7.DataGridView1.Rows.Count)
+                Assert.Equal(New Size(202, 235), Forms.Form7.PictureBox2.Image.Size)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ParametersBindByPositionNotByName()
         OnScreen(
             Sub()
