@@ -43,8 +43,8 @@ Namespace Global.System.Data.OleDb
         End Sub
     End Class
 
+    ''' <summary>A parameter; its name is only a label, as the value binds by position.</summary>
     Public Class OleDbParameter
-        Public Property ParameterName As String
         Public Property Value As Object
     End Class
 
@@ -52,7 +52,7 @@ Namespace Global.System.Data.OleDb
         Inherits ObjectModel.Collection(Of OleDbParameter)
 
         Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As OleDbParameter
-            Dim parameter As New OleDbParameter With {.ParameterName = parameterName, .Value = value}
+            Dim parameter As New OleDbParameter With {.Value = value}
             Add(parameter)
             Return parameter
         End Function
