@@ -70,9 +70,9 @@ Public Class Form33
                 Form22.poss.Text = "لا شيء"
 
                 Form22.poste.Text = "0,00"
-                Form22.autre.Text = "0,00"
-                Form22.fam.Text = "0,00"
-                Form22.def.Text = "0,00"
+                Form22.autre.Text = "0.00"
+                Form22.fam.Text = "0.00"
+                Form22.def.Text = "0.00"
                 Form22.exp.Text = "0,00"
                 Form22.dara.Text = "0"
                 Form22.p1.Text = "0"

@@ -1,4 +1,4 @@
-Public Class EditEmployeeTests
+﻿Public Class EditEmployeeTests
 
     <Fact>
     Public Sub NewGradeAndEchelonAreSavedWithTheirPay()
@@ -23,6 +23,23 @@ Public Class EditEmployeeTests
                 ' administration allowance and the post's 2500 kept.
                 Assert.Equal({13, 5, 6525, 8133.75, 43168.75, 3885.3, 5284, 33999.45},
                              {row("categorie"), row("exp"), row("expm"), row("monadm"), row("total"), row("ss"), row("impp"), row("ne")}.Select(Function(v) Math.Round(CDbl(v), 2)))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BackAfterANewDivisionClosesTheEditScreen()
+        OnScreen(
+            Sub()
+                StoreEmployee()
+                SelectEmployee()
+                Forms.Form7.Button6.PerformClick()
+                Dim form22 As Form22 = Forms.Form22
+                form22.Button1.PerformClick()
+                ClickRow(Forms.Form33.DataGridView1, 1)
+                Answering(Sub() Forms.Form33.Button1.PerformClick(), DialogResult.Yes)
+                form22.Button3.PerformClick()
+                Assert.True(form22.IsDisposed)
+                Assert.True(Forms.Form7.Visible)
             End Sub)
     End Sub
 
