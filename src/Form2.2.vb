@@ -119,10 +119,10 @@ Partial Public Class Form2
 
         End If
 
-        If CInt(p3.Text) = 0 Then
+        If Val(p3.Text) = 0 Then
             monact.Text = "0,00"
         Else
-            monact.Text = ((((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p3.Text)) * 0.01)).ToString("##,##,###.00")
+            monact.Text = ((((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p3.Text)) * 0.01)).ToString("##,##,###.00")
             If Val(ncho.Text) = 11 Then
                 monact.Text = Fix(monact.Text / 173.33 * 100) / 100
             End If
@@ -147,7 +147,7 @@ Partial Public Class Form2
         End If
        
 
-        If CInt(p10.Text) = 0 Then
+        If Val(p10.Text) = 0 Then
             ftravail.Text = "0,00"
         Else
             ' Val accepts a decimal percentage here and reads only a period as the separator,
@@ -188,10 +188,9 @@ Partial Public Class Form2
         T1(4) = 372000
         T1(5) = 3367999.65
         ttr = soumis * 12
-        ' Stops at the first bracket whose upper bound reaches the annual amount. Above TR(5) the
-        ' loop ends with d2 at 6, past the arrays, so the annual amount must stay at or below
-        ' 9999999.
-        For d2 = 1 To 5
+        ' Stops at the first bracket whose upper bound reaches the annual amount. Above TR(4) the
+        ' loop ends with d2 at 5, the top bracket, whatever the amount.
+        For d2 = 1 To 4
             If ttr <= TR(d2) Then
                 Exit For
             End If
@@ -257,13 +256,13 @@ Partial Public Class Form2
         ' so blank counts as 0 and their TextChanged handlers can recalculate on every keystroke.
         If Val(ncho.Text) = 11 Then
 
-            i = Fix((CDbl(monreg.Text) + CDbl(monact.Text) + CDbl(monadm.Text) + CDbl(montech.Text) + CDbl(monrisque.Text) + CDbl(mondom.Text) + CDbl(moninsp.Text) + CDbl(mondoc.Text) + CDbl(ftravail.Text) + CDbl(joza.Text) + CInt(poste.Text) + Val(def.Text) + Val(autre.Text) + Fix(CInt(sbtext.Text) / 173.33 * 100) / 100 + Fix(CInt(exp.Text) / 173.33 * 100) / 100) * 108.33 * 100) / 100
+            i = Fix((CDbl(monreg.Text) + CDbl(monact.Text) + CDbl(monadm.Text) + CDbl(montech.Text) + CDbl(monrisque.Text) + CDbl(mondom.Text) + CDbl(moninsp.Text) + CDbl(mondoc.Text) + CDbl(ftravail.Text) + CDbl(joza.Text) + CDbl(poste.Text) + Val(def.Text) + Val(autre.Text) + Fix(CInt(sbtext.Text) / 173.33 * 100) / 100 + Fix(CInt(exp.Text) / 173.33 * 100) / 100) * 108.33 * 100) / 100
         Else
             i = (((CInt(sbtext.Text)) + CInt(exp.Text)) * Val(p10.Text) * 0.01) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p6.Text) * 0.01) + _
             (((CInt(sbtext.Text)) + CInt(exp.Text)) * Val(p3.Text) * 0.01) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p4.Text) * 0.01) + _
             CInt(p9.Text) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p8.Text) * 0.01) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p2.Text) * 0.01) + _
             (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p7.Text) * 0.01) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p5.Text) * 0.01) + _
-            CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CInt(poste.Text) + Val(def.Text) + Val(autre.Text)
+            CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CDbl(poste.Text) + Val(def.Text) + Val(autre.Text)
 
         End If
 
@@ -301,18 +300,18 @@ Partial Public Class Form2
             (((CInt(sbtext.Text)) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * Val(p3.Text) * 0.01) + CInt(exp.Text)) * CInt(p4.Text) * 0.01) + _
             CInt(p9.Text) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p8.Text) * 0.01) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p2.Text) * 0.01) + _
             (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p7.Text) * 0.01) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p5.Text) * 0.01) + _
-            CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CInt(poste.Text) + Val(def.Text) + Val(autre.Text) + Val(monact.Text) = 0 Then
+            CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CDbl(poste.Text) + Val(def.Text) + Val(autre.Text) + Val(monact.Text) = 0 Then
 
             total.Text = "0,00"
         Else
             If Val(ncho.Text) = 11 Then
-                total.Text = Fix((CDbl(monreg.Text) + CDbl(monact.Text) + CDbl(monadm.Text) + CDbl(montech.Text) + CDbl(monrisque.Text) + CDbl(mondom.Text) + CDbl(moninsp.Text) + CDbl(mondoc.Text) + CDbl(ftravail.Text) + CDbl(joza.Text) + CInt(poste.Text) + Val(def.Text) + Val(autre.Text) + Fix(CInt(sbtext.Text) / 173.33 * 100) / 100 + Fix(CInt(exp.Text) / 173.33 * 100) / 100) * 108.33 * 100) / 100
+                total.Text = Fix((CDbl(monreg.Text) + CDbl(monact.Text) + CDbl(monadm.Text) + CDbl(montech.Text) + CDbl(monrisque.Text) + CDbl(mondom.Text) + CDbl(moninsp.Text) + CDbl(mondoc.Text) + CDbl(ftravail.Text) + CDbl(joza.Text) + CDbl(poste.Text) + Val(def.Text) + Val(autre.Text) + Fix(CInt(sbtext.Text) / 173.33 * 100) / 100 + Fix(CInt(exp.Text) / 173.33 * 100) / 100) * 108.33 * 100) / 100
             Else
                 total.Text = ((((CInt(sbtext.Text)) + CInt(exp.Text)) * Val(p10.Text) * 0.01) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p6.Text) * 0.01) + _
                 (((CInt(sbtext.Text)) + CInt(exp.Text)) * Val(p3.Text) * 0.01) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p4.Text) * 0.01) + _
                 CInt(p9.Text) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p8.Text) * 0.01) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p2.Text) * 0.01) + _
                 (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p7.Text) * 0.01) + (((CInt(sbtext.Text)) + CInt(exp.Text)) * CInt(p5.Text) * 0.01) + _
-                CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CInt(poste.Text) + Val(def.Text) + Val(autre.Text)).ToString("##,##,###.00")
+                CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CDbl(poste.Text) + Val(def.Text) + Val(autre.Text)).ToString("##,##,###.00")
 
             End If
 

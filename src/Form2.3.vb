@@ -37,6 +37,7 @@ Partial Public Class Form2
             MsgBox("يجب ادخال معطيات الموظف اولا  ", MsgBoxStyle.Information, "nadir message")
         Else
             Dim yes As MsgBoxResult = MsgBox("هــل  تريـد  فعـلا إضافة الموظف " & noma.Text & "  " & prea.Text & " ؟ ", MsgBoxStyle.YesNo, "samir message")
+            Try
             If yes = vbYes Then
 
 
@@ -49,8 +50,8 @@ Partial Public Class Form2
 
 
                 ' The connection is opened only after the user confirms. Closing it at the end
-                ' also runs when the user answered No, and Close on a connection that was never
-                ' opened does nothing.
+                ' also runs when the user answered No or a step below failed, and Close on a
+                ' connection that was never opened does nothing.
                 Dim cmd As OleDbCommand = New OleDbCommand
                 cmd.Connection = con
                 con.Open()
@@ -86,8 +87,8 @@ Partial Public Class Form2
                     cmd.Parameters.AddWithValue("@silke", (Label6.Text))
                     cmd.Parameters.AddWithValue("@roteba", (TextBox2.Text))
                     ' CDbl and CInt throw InvalidCastException on empty or non-numeric text, and
-                    ' by then the connection is already open. Only noma, prea and TextBox2 are
-                    ' checked beforehand.
+                    ' by then the connection is already open; the Finally below closes it. Only
+                    ' noma, prea and TextBox2 are checked beforehand.
                     cmd.Parameters.AddWithValue("@categorie", CDbl(Trim(Label7.Text)))
                     cmd.Parameters.AddWithValue("@echlant", CDbl(Trim(Label8.Text)))
                     cmd.Parameters.AddWithValue("@postes", (poss.Text))
@@ -135,9 +136,9 @@ Partial Public Class Form2
                     cmd.ExecuteNonQuery()
                     MsgBox("تــم إضافة الموظف  " & noma.Text & "  " & prea.Text & " بنجاح  ", MsgBoxStyle.Information, "samir message ")
 
-                    ' File.Copy throws if this photo file already exists. The row is already
-                    ' inserted at that point, but the counter update below does not run.
-                    File.Copy(patch.Text, Application.StartupPath + "\photo\" & n.Text & ".jpg")
+                    ' A photo file left under this number, by an employee deleted since, is
+                    ' overwritten.
+                    File.Copy(patch.Text, Application.StartupPath + "\photo\" & n.Text & ".jpg", True)
 
                     cmd.Parameters.Clear()
                     ' There is no WHERE clause, so every row of tb3 takes the new number. The next
@@ -173,7 +174,9 @@ Partial Public Class Form2
             Else
             End If
 
+            Finally
             con.Close()
+            End Try
         End If
     End Sub
 
@@ -188,9 +191,8 @@ Partial Public Class Form2
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Dim FilePath As String = OpenFileDialog1.FileName
-            ' The stream stays open for as long as the image lives, so the file stays open
-            ' read-only. File.Copy can still read it because the stream shares read access.
-            Picbox.Image = System.Drawing.Image.FromStream(AddPictureToBox(FilePath))
+            ' The file is read into memory, so it is not held open while the image lives.
+            Picbox.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(FilePath)))
             patch.Text = OpenFileDialog1.FileName.ToString
         End If
 

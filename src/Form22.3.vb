@@ -153,10 +153,10 @@ Partial Public Class Form22
             ' p9 is a fixed amount, not a percentage, and is never rescaled when ncho is 11.
             mondoc.Text = CInt(p9.Text).ToString("##,##,###.00")
         End If
-        If CInt(p3.Text) = 0 Then
+        If Val(p3.Text) = 0 Then
             monact.Text = "0,00"
         Else
-            monact.Text = ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p3.Text) * 0.01).ToString("##,##,###.00")
+            monact.Text = ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p3.Text) * 0.01).ToString("##,##,###.00")
             If Val(ncho.Text) = 11 Then
 
                 monact.Text = (Fix((monact.Text / 173.33 * 100)) / 100).ToString("##,##,###.00")
@@ -187,12 +187,11 @@ Partial Public Class Form22
 
         End If
 
-        If CInt(p10.Text) = 0 Then
+        If Val(p10.Text) = 0 Then
             ftravail.Text = "0,00"
 
         Else
-            ' p10 is tested with CInt but applied with Val, so a fractional rate is used as
-            ' entered here.
+            ' p10 is tested and applied with Val, so a fractional rate is used as entered here.
             ftravail.Text = ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p10.Text) * 0.01).ToString("##,##,###.00")
             If Val(ncho.Text) = 11 Then
 
@@ -243,8 +242,9 @@ Partial Public Class Form22
         tab(5) = 3367999.65
         an = soumis * 12
         ' This finds the first bracket whose upper bound covers the yearly amount. For example,
-        ' 30000 a month gives 360000, so i = 3 and the rate is 20%.
-        For i = 1 To 5
+        ' 30000 a month gives 360000, so i = 3 and the rate is 20%. Above tabt(4) the loop ends
+        ' with i at 5, the top bracket.
+        For i = 1 To 4
             If an <= tabt(i) Then
                 Exit For
             End If
@@ -293,9 +293,9 @@ Partial Public Class Form22
 
             ' When ncho is 11 the sum reads the amount boxes that data2 fills, so data2 must run
             ' before data3.
-            i = Fix((CDbl(monreg.Text) + CDbl(monact.Text) + CDbl(monadm.Text) + CDbl(montech.Text) + CDbl(monrisque.Text) + CDbl(mondom.Text) + CDbl(moninsp.Text) + CDbl(mondoc.Text) + CDbl(ftravail.Text) + CDbl(joza.Text) + CInt(poste.Text) + CDbl(def.Text) + CDbl(autre.Text) + Fix(CInt(sbtext.Text) / 173.33 * 100) / 100 + Fix(CInt(exp.Text) / 173.33 * 100) / 100) * 108.33 * 100) / 100
+            i = Fix((CDbl(monreg.Text) + CDbl(monact.Text) + CDbl(monadm.Text) + CDbl(montech.Text) + CDbl(monrisque.Text) + CDbl(mondom.Text) + CDbl(moninsp.Text) + CDbl(mondoc.Text) + CDbl(ftravail.Text) + CDbl(joza.Text) + CDbl(poste.Text) + CDbl(def.Text) + CDbl(autre.Text) + Fix(CInt(sbtext.Text) / 173.33 * 100) / 100 + Fix(CInt(exp.Text) / 173.33 * 100) / 100) * 108.33 * 100) / 100
         Else
-            i = ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p10.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p6.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p3.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p4.Text) * 0.01) + CInt(p9.Text) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p8.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p2.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p7.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p5.Text) * 0.01) + CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CInt(poste.Text) + CDbl(def.Text) + CDbl(autre.Text)
+            i = ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p10.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p6.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p3.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p4.Text) * 0.01) + CInt(p9.Text) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p8.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p2.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p7.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p5.Text) * 0.01) + CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CDbl(poste.Text) + CDbl(def.Text) + CDbl(autre.Text)
 
         End If
         ' This is the same ends-in-5 adjustment as in data2, so Math.Round cannot round a half
@@ -334,7 +334,7 @@ Partial Public Class Form22
             imp.Text = CDbl(IRG2008(cc)).ToString("##,##,###.00")
         End If
 
-        If ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p10.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p6.Text) * 0.01) + (CInt(sbtext.Text) + ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p3.Text) * 0.01) + CInt(exp.Text)) * CInt(p4.Text) * 0.01 + CInt(p9.Text) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p8.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p2.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p7.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p5.Text) * 0.01) + CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CInt(poste.Text) + CDbl(def.Text) + CDbl(autre.Text) + (Val(monact.Text)) = 0 Then
+        If ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p10.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p6.Text) * 0.01) + (CInt(sbtext.Text) + ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p3.Text) * 0.01) + CInt(exp.Text)) * CInt(p4.Text) * 0.01 + CInt(p9.Text) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p8.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p2.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p7.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p5.Text) * 0.01) + CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CDbl(poste.Text) + CDbl(def.Text) + CDbl(autre.Text) + (Val(monact.Text)) = 0 Then
 
             total.Text = "0,00"
 
@@ -342,10 +342,10 @@ Partial Public Class Form22
 
             If Val(ncho.Text) = 11 Then
 
-                total.Text = (Fix((CDbl(monreg.Text) + CDbl(monact.Text) + CDbl(monadm.Text) + CDbl(montech.Text) + CDbl(monrisque.Text) + CDbl(mondom.Text) + CDbl(moninsp.Text) + CDbl(mondoc.Text) + CDbl(ftravail.Text) + CDbl(joza.Text) + CInt(poste.Text) + CDbl(def.Text) + CDbl(autre.Text) + Fix(CInt(sbtext.Text) / 173.33 * 100) / 100 + Fix(CInt(exp.Text) / 173.33 * 100) / 100) * 108.33 * 100) / 100).ToString("##,##,###.00")
+                total.Text = (Fix((CDbl(monreg.Text) + CDbl(monact.Text) + CDbl(monadm.Text) + CDbl(montech.Text) + CDbl(monrisque.Text) + CDbl(mondom.Text) + CDbl(moninsp.Text) + CDbl(mondoc.Text) + CDbl(ftravail.Text) + CDbl(joza.Text) + CDbl(poste.Text) + CDbl(def.Text) + CDbl(autre.Text) + Fix(CInt(sbtext.Text) / 173.33 * 100) / 100 + Fix(CInt(exp.Text) / 173.33 * 100) / 100) * 108.33 * 100) / 100).ToString("##,##,###.00")
 
             Else
-                total.Text = (((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p10.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p6.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p3.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p4.Text) * 0.01) + CInt(p9.Text) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p8.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p2.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p7.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p5.Text) * 0.01) + CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CInt(poste.Text) + CDbl(def.Text) + CDbl(autre.Text)).ToString("##,##,###.00")
+                total.Text = (((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p10.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p6.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * Val(p3.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p4.Text) * 0.01) + CInt(p9.Text) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p8.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p2.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p7.Text) * 0.01) + ((CInt(sbtext.Text) + CInt(exp.Text)) * CInt(p5.Text) * 0.01) + CInt(sbtext.Text) + CInt(exp.Text) + CInt(joza.Text) + CDbl(poste.Text) + CDbl(def.Text) + CDbl(autre.Text)).ToString("##,##,###.00")
 
 
             End If

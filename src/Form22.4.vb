@@ -35,7 +35,10 @@ Partial Public Class Form22
     ''' photo, then reloads the record and reformats the amounts.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        pic2.Image.Dispose()
+        If pic2.Image Is Nothing Then
+        Else
+            pic2.Image.Dispose()
+        End If
         ' The box must not paint the disposed image while the message below is shown; form()
         ' gives it the saved photo again.
         pic2.Image = Nothing
@@ -43,6 +46,7 @@ Partial Public Class Form22
         Dim cmd As New OleDbCommand
         cmd.Connection = con
         con.Open()
+        Try
         cmd.Parameters.Clear()
         If pic2.Image Is Nothing Then
         Else
@@ -93,7 +97,8 @@ Partial Public Class Form22
         cmd.Parameters.AddWithValue("@silke", Label6.Text)
         cmd.Parameters.AddWithValue("@roteba", TextBox2.Text)
         ' CDbl parses in the current culture and throws on empty or non-numeric text. Any such
-        ' failure stops the save before ExecuteNonQuery runs.
+        ' failure stops the save before ExecuteNonQuery runs, and the Finally below closes the
+        ' connection.
         cmd.Parameters.AddWithValue("@categorie", CDbl(Trim(Label7.Text)))
         cmd.Parameters.AddWithValue("@echlant", CDbl(Trim(Label8.Text)))
         cmd.Parameters.AddWithValue("@postes", poss.Text)
@@ -139,7 +144,9 @@ Partial Public Class Form22
         cmd.ExecuteNonQuery()
         MsgBox("تــم تعديل بيانات الموظف  " & noma.Text & "  " & prea.Text & " بنجاح  ", MsgBoxStyle.Information, Title:="samir message ")
         cmd.Dispose()
+        Finally
         con.Close()
+        End Try
         con.Open()
         ' The reload selects the row whose n equals dd.
         dp = New OleDbDataAdapter("Select * From tb1 where n=" & dd, con)
@@ -211,9 +218,9 @@ Partial Public Class Form22
         dig.Title = "Select Picture"
         If dig.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             Dim imagePath As String = dig.FileName
-            ' Image.FromStream needs its stream open for as long as the image lives, so the stream
-            ' is not closed here.
-            ImageB = Image.FromStream(AddPictureToBox(imagePath))
+            ' The file is read into memory, as form() does, so it is not held open while ImageB
+            ' lives.
+            ImageB = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
             pic2.Image = ImageB
 
 

@@ -9,12 +9,15 @@ Public Class Form3
     Sub data()
         Dim sa As DataSet
         con.Open()
+        Try
         ' Rows are listed by cod.
         dp = New OleDbDataAdapter("Select * From cho ORDER BY cod", con)
         sa = New DataSet
         sa.Clear()
         dp.Fill(sa, "cho")
+        Finally
         con.Close()
+        End Try
         DataGridView1.DataSource = sa.Tables("cho")
 
         ' These widths and headers assume cho has at least three columns. With fewer, the Columns

@@ -37,11 +37,11 @@ Public Class Form6
     End Sub
 
     Protected Overridable Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        Dim ss As Integer
+        Dim ss As Double
         If pos.Text = "" Then
             MsgBox("قم باختيار منصب الموظف  ", MsgBoxStyle.Information, "renvafen message ")
         Else
-            If postee.Text = 0 Then
+            If Val(postee.Text) = 0 Then
                 Form2.poste.Text = "0,00"
                 Form2.poss.Text = pos.Text
                 Form2.data2()
@@ -49,9 +49,8 @@ Public Class Form6
                 Me.Close()
                 Form2.Show()
             Else
-                ' Assigning the text to an Integer rounds any fractional amount and throws on
-                ' non-numeric text. The format adds culture group separators, e.g. 1500 becomes
-                ' 1,500.00 under en-US.
+                ' The amount keeps its fraction. The format adds culture group separators, e.g.
+                ' 1500.5 becomes 1,500.50 under en-US.
                 ss = postee.Text
                 Form2.poste.Text = ss.ToString("##,##,###.00")
                 Form2.poss.Text = pos.Text

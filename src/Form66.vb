@@ -9,7 +9,7 @@ Public Class Form66
             MsgBox("قم باختيار منصب الموظف  ", MsgBoxStyle.Information, "renvafen message ")
             Exit Sub
         End If
-        Dim amount As Integer = postee.Text
+        Dim amount As Double = If(Val(postee.Text) = 0, 0, CDbl(postee.Text))
         Form22.poste.Text = If(amount = 0, "0,00", amount.ToString("##,##,###.00"))
         Form22.poss.Text = pos.Text
         Form22.data2()

@@ -80,10 +80,11 @@ Public Class Form7
         End If
         Me.Hide()
         ' The photo is read into memory, so photo\<n>.jpg is not held open; the image itself is
-        ' released here while this form is hidden.
+        ' released here while this form is hidden, and taken out of the box so it is not painted.
         If PictureBox2.Image Is Nothing Then
         Else
             PictureBox2.Image.Dispose()
+            PictureBox2.Image = Nothing
         End If
         ' nemp always comes from grid column 0, so it must be text CInt can parse.
         Form22.dd = CInt(nemp.Text)
@@ -468,6 +469,7 @@ Public Class Form7
             Dim comm As New OleDbCommand()
             comm.Connection = con
             con.Open()
+            Try
             ' The delete runs only if row n still exists. Otherwise nothing is reported and the
             ' grid is reloaded anyway.
             comm.CommandText = "select n from tb1 where n=@f5"
@@ -486,7 +488,9 @@ Public Class Form7
                 dr.Close()
             End If
             comm.Dispose()
+            Finally
             con.Close()
+            End Try
             ' Reloading clears nemp, so the deleted employee can no longer be passed to other
             ' screens.
             info()

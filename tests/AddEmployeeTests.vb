@@ -40,6 +40,49 @@ Public Class AddEmployeeTests
     End Sub
 
     <Fact>
+    Public Sub SaveAfterAFailedOneStoresTheEmployeeOverADeletedOnesPhoto()
+        OnScreen(
+            Sub()
+                StoreEmployee()
+                SelectEmployee()
+                Answering(Sub() Forms.Form7.Button11.PerformClick(), DialogResult.Yes, DialogResult.OK)
+                OpenForm2()
+                Dim form2 As Form2 = Forms.Form2
+                Assert.Equal("1", form2.n.Text)
+                form2.noma.Text = "بن علي"
+                form2.prea.Text = "أحمد"
+                form2.TextBox2.Text = "ملحق إدارة"
+                Assert.Throws(Of InvalidCastException)(Sub() Answering(Sub() form2.Button6.PerformClick(), DialogResult.Yes))
+                form2.ncho.Text = "1"
+                Answering(Sub() form2.Button6.PerformClick(), DialogResult.Yes, DialogResult.OK)
+                Assert.Equal(1, Query("select * from tb1").Rows.Count)
+                Assert.Equal(1L, Query("select n from tb3").Rows(0)(0))
+                Assert.Equal("2", form2.n.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FractionalRatesAndPostAmountsAreShownAsTheyAreTotalled()
+        OnScreen(
+            Sub()
+                Dim form2 As Form2 = Forms.Form2
+                form2.sbtext.Text = "10,000.00"
+                form2.p3.Text = "2.5"
+                form2.p10.Text = "0.5"
+                Forms.Form6.Show()
+                Forms.Form6.pos.Text = "رئيس مكتب"
+                Forms.Form6.postee.Text = "1500.5"
+                Forms.Form6.Button1.PerformClick()
+                Assert.Equal({250, 50, 1500.5, 11800.5}, {form2.monact, form2.ftravail, form2.poste, form2.total}.Select(Function(l) CDbl(l.Text)))
+                Forms.Form6.Show()
+                Forms.Form6.pos.Text = "رئيس مكتب"
+                Forms.Form6.postee.Text = ""
+                Forms.Form6.Button1.PerformClick()
+                Assert.Equal("0,00", form2.poste.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveWithoutNameSaysSoAndWritesNothing()
         OnScreen(
             Sub()
@@ -56,8 +99,9 @@ Public Class AddEmployeeTests
                 Dim form2 As Form2 = Forms.Form2
                 ' 120000 a year and less pays nothing; 20000 a month is taxed 2000, less the
                 ' abatement's floor of 1000; 30000 is taxed 4000, less its cap of 1500; 150000 a
-                ' month falls in the 35% bracket.
-                Assert.Equal({0, 1000, 2500, 40000}, {10000, 20000, 30000, 150000}.Select(Function(m) CDbl(form2.IRG2008(m))))
+                ' month falls in the 35% bracket, and so does 1000000, past the table's last bound.
+                Assert.Equal({0, 1000, 2500, 40000, 337500}, {10000, 20000, 30000, 150000, 1000000}.Select(Function(m) CDbl(form2.IRG2008(m))))
+                Assert.Equal(337500, CDbl(Forms.Form22.IRG2008(1000000)))
             End Sub)
     End Sub
 

@@ -1,13 +1,18 @@
 ﻿Public Class EditEmployeeTests
 
+    ''' <summary>Form22 opened on stored employee 1 from Form7.</summary>
+    Private Shared Function OpenForm22() As Form22
+        StoreEmployee()
+        SelectEmployee()
+        Forms.Form7.Button6.PerformClick()
+        Return Forms.Form22
+    End Function
+
     <Fact>
     Public Sub NewGradeAndEchelonAreSavedWithTheirPay()
         OnScreen(
             Sub()
-                StoreEmployee()
-                SelectEmployee()
-                Forms.Form7.Button6.PerformClick()
-                Dim form22 As Form22 = Forms.Form22
+                Dim form22 As Form22 = OpenForm22()
                 Assert.Equal("بن علي", form22.noma.Text)
                 form22.Button2.PerformClick()
                 ClickRow(Forms.Form44.DataGridView1, 2)
@@ -27,13 +32,40 @@
     End Sub
 
     <Fact>
+    Public Sub SaveAfterAFailedOneStoresTheChange()
+        OnScreen(
+            Sub()
+                Dim form22 As Form22 = OpenForm22()
+                form22.noma.Text = "بن عمر"
+                form22.Label7.Text = ""
+                Assert.Throws(Of InvalidCastException)(Sub() form22.Button6.PerformClick())
+                form22.Label7.Text = "8"
+                Assert.Single(Answering(Sub() form22.Button6.PerformClick()))
+                Assert.Equal("بن عمر", Query("select noma from tb1 where n=1").Rows(0)(0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FractionalRatesAndPostAmountsAreShownAsTheyAreTotalled()
+        OnScreen(
+            Sub()
+                Dim form22 As Form22 = OpenForm22()
+                form22.p3.Text = "2.5"
+                form22.p10.Text = "0.5"
+                Forms.Form66.Show()
+                Forms.Form66.pos.Text = "رئيس مكتب"
+                Forms.Form66.postee.Text = "1500.5"
+                Forms.Form66.Button1.PerformClick()
+                ' 2.5% and 0.5% of base 17055 and echelon 2565.
+                Assert.Equal({490.5, 98.1, 1500.5, 25633.1}, {form22.monact, form22.ftravail, form22.poste, form22.total}.Select(Function(l) Math.Round(CDbl(l.Text), 2)))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub BackAfterANewDivisionClosesTheEditScreen()
         OnScreen(
             Sub()
-                StoreEmployee()
-                SelectEmployee()
-                Forms.Form7.Button6.PerformClick()
-                Dim form22 As Form22 = Forms.Form22
+                Dim form22 As Form22 = OpenForm22()
                 form22.Button1.PerformClick()
                 ClickRow(Forms.Form33.DataGridView1, 1)
                 Answering(Sub() Forms.Form33.Button1.PerformClick(), DialogResult.Yes)
