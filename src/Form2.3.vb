@@ -191,23 +191,24 @@ Partial Public Class Form2
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
             Dim FilePath As String = OpenFileDialog1.FileName
-            ' The file is read into memory, so it is not held open while the image lives.
-            Picbox.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(FilePath)))
+            ' The stream holds the file's bytes in memory, so the file is not held open while the
+            ' image lives.
+            Picbox.Image = System.Drawing.Image.FromStream(AddPictureToBox(FilePath))
             patch.Text = OpenFileDialog1.FileName.ToString
         End If
 
     End Sub
 
     ''' <summary>
-    ''' Returns an open read-only stream that the caller owns. Other processes can read the file
-    ''' while the stream is open, but cannot write to it.
+    ''' Returns a stream over the file's bytes, read into memory, so the file itself is closed
+    ''' when this returns.
     ''' </summary>
-    Public Function AddPictureToBox(ByVal filename As String) As FileStream
+    Public Function AddPictureToBox(ByVal filename As String) As MemoryStream
 
-        ' When FromStream is called, the stream is left open 
-        ' for the life of the Bitmap, and must be closed manually.   
+        ' When FromStream is called, the stream is left open for the life of the Bitmap; it holds
+        ' no file handle.
 
-        Dim s As New FileStream(filename, FileMode.Open, FileAccess.Read)
+        Dim s As New MemoryStream(File.ReadAllBytes(filename))
         Return s
     End Function
 

@@ -218,9 +218,9 @@ Partial Public Class Form22
         dig.Title = "Select Picture"
         If dig.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             Dim imagePath As String = dig.FileName
-            ' The file is read into memory, as form() does, so it is not held open while ImageB
-            ' lives.
-            ImageB = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
+            ' The stream holds the file's bytes in memory, as form() reads them, so the file is
+            ' not held open while ImageB lives.
+            ImageB = Image.FromStream(AddPictureToBox(imagePath))
             pic2.Image = ImageB
 
 
@@ -230,12 +230,11 @@ Partial Public Class Form22
         patch3.Text = dig.FileName.ToString
     End Sub
     ''' <summary>
-    ''' Opens the file read-only. Ownership of the stream passes to the caller.
+    ''' Reads the file into memory. Ownership of the stream passes to the caller; the file itself
+    ''' is closed when this returns.
     ''' </summary>
-    Public Function AddPictureToBox(ByVal filename As String) As FileStream
-        Dim srcFileStream As New FileStream(
-                           filename, FileMode.Open,
-                           FileAccess.Read)
+    Public Function AddPictureToBox(ByVal filename As String) As MemoryStream
+        Dim srcFileStream As New MemoryStream(File.ReadAllBytes(filename))
         Return srcFileStream
     End Function
 End Class
