@@ -1,5 +1,5 @@
 -- Schema and starting rows of paie.mdb. The code reads columns by position, so their order
--- matters; tb1 follows the INSERT of Form2.3 and the types of tb1TableAdapter.Insert.
+-- matters; tb1 follows the INSERT in Form2.Save.vb and the types of tb1TableAdapter.Insert.
 CREATE TABLE tb1 (
   n INTEGER PRIMARY KEY,
   noma TEXT,
