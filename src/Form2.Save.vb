@@ -194,7 +194,7 @@ Partial Public Class Form2
             ' The stream holds the file's bytes in memory, so the file is not held open while the
             ' image lives.
             Picbox.Image = System.Drawing.Image.FromStream(AddPictureToBox(FilePath))
-            patch.Text = OpenFileDialog1.FileName.ToString
+            patch.Text = OpenFileDialog1.FileName
         End If
 
     End Sub

@@ -227,7 +227,7 @@ Partial Public Class Form22
         End If
         ' When the dialog is cancelled, FileName is empty. patch3 then becomes "", and Button6
         ' keeps the existing photo.
-        patch3.Text = dig.FileName.ToString
+        patch3.Text = dig.FileName
     End Sub
     ''' <summary>
     ''' Reads the file into memory. Ownership of the stream passes to the caller; the file itself

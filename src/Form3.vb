@@ -7,18 +7,18 @@ Public Class Form3
         Call data()
     End Sub
     Sub data()
-        Dim sa As DataSet
+        Dim ds As DataSet
         con.Open()
         Try
         ' Rows are listed by cod.
         dp = New OleDbDataAdapter("Select * From cho ORDER BY cod", con)
-        sa = New DataSet
-        sa.Clear()
-        dp.Fill(sa, "cho")
+        ds = New DataSet
+        ds.Clear()
+        dp.Fill(ds, "cho")
         Finally
         con.Close()
         End Try
-        DataGridView1.DataSource = sa.Tables("cho")
+        DataGridView1.DataSource = ds.Tables("cho")
 
         ' These widths and headers assume cho has at least three columns. With fewer, the Columns
         ' indexer throws on load.

@@ -107,8 +107,8 @@ Public Class Form33
         If e.RowIndex = -1 Then Exit Sub
         ' A click on the header row gives RowIndex -1 and is ignored. Otherwise the first column
         ' goes into the hidden ncho label and the second into the visible cho label.
-        ncho.Text = CStr(DataGridView1.Item(0, e.RowIndex).Value)
-        cho.Text = CStr(DataGridView1.Item(1, e.RowIndex).Value)
+        ncho.Text = DataGridView1.Item(0, e.RowIndex).Value
+        cho.Text = DataGridView1.Item(1, e.RowIndex).Value
 
     End Sub
 

@@ -17,11 +17,11 @@ Public Class Form5
             ' reads exp in the table's own order. Field a must be set before the form loads,
             ' because Load calls this method.
             dp2 = New OleDbDataAdapter("Select * From expc where indice=" & a & " ORDER BY echalant", con)
-            Dim daaa2 As New DataSet
-            daaa2.Clear()
-            dp2.Fill(daaa2, "expc")
+            Dim ds As New DataSet
+            ds.Clear()
+            dp2.Fill(ds, "expc")
             con.Close()
-            DataGridView1.DataSource = daaa2.Tables("expc")
+            DataGridView1.DataSource = ds.Tables("expc")
             ' Columns are addressed by position, so both tables need at least three columns:
             ' column 0 is hidden, 1 feeds okk and 2 feeds ok.
             DataGridView1.Columns.Item(0).Width = 50
@@ -37,11 +37,11 @@ Public Class Form5
         Else
             con.Open()
             dp2 = New OleDbDataAdapter("Select * From exp where indice=" & a, con)
-            Dim daaa As New DataSet
-            daaa.Clear()
-            dp2.Fill(daaa, "exp")
+            Dim ds As New DataSet
+            ds.Clear()
+            dp2.Fill(ds, "exp")
             con.Close()
-            DataGridView1.DataSource = daaa.Tables("exp")
+            DataGridView1.DataSource = ds.Tables("exp")
             DataGridView1.Columns.Item(0).Width = 50
             DataGridView1.Columns.Item(1).Width = 50
             DataGridView1.Columns.Item(2).Width = 59

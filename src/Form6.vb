@@ -7,12 +7,12 @@ Public Class Form6
         con.Open()
 
         dp3 = New OleDbDataAdapter("Select * From nat ", con)
-        Dim rows As New DataSet()
-        rows.Clear()
-        dp3.Fill(rows, "nat")
+        Dim ds As New DataSet()
+        ds.Clear()
+        dp3.Fill(ds, "nat")
         con.Close()
 
-        DataGridView1.DataSource = rows.Tables("nat")
+        DataGridView1.DataSource = ds.Tables("nat")
         ' Columns are set by position, so nat must keep number, position name and amount as its
         ' first three columns.
         DataGridView1.Columns(0).Width = 50
