@@ -183,9 +183,6 @@ Partial Public Class Form22
         exp.Text = CDbl(exp.Text).ToString("##,##,###.00")
         poste.Text = CDbl(poste.Text).ToString("##,##,###.00")
         sbtext.Text = CDbl(sbtext.Text).ToString("##,##,###.00")
-        def.Text = def.Text
-        autre.Text = autre.Text
-        fam.Text = fam.Text
         monreg.Text = CDbl(monreg.Text).ToString("##,##,###.00")
         monact.Text = CDbl(monact.Text).ToString("##,##,###.00")
         monadm.Text = CDbl(monadm.Text).ToString("##,##,###.00")
