@@ -47,7 +47,7 @@ Partial Public Class Form2
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.Close()
         Form7.info()
-        Form7.PictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath & "\photo\vide.jpg")))
+        Form7.PictureBox2.Image = Image.FromStream(AddPictureToBox(Application.StartupPath & "\photo\vide.jpg"))
         Form7.Show()
     End Sub
 

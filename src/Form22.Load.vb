@@ -187,8 +187,8 @@ Partial Public Class Form22
         ' Close does not end this handler, so the Form7 calls below still run.
         Me.Close()
         Form7.info()
-        ' ReadAllBytes throws if photo\vide.jpg is missing from the startup folder.
-        Form7.PictureBox2.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath & "\photo\vide.jpg")))
+        ' AddPictureToBox throws if photo\vide.jpg is missing from the startup folder.
+        Form7.PictureBox2.Image = Image.FromStream(AddPictureToBox(Application.StartupPath & "\photo\vide.jpg"))
         Form7.Show()
     End Sub
 

@@ -172,7 +172,7 @@ Partial Public Class Form22
 
         ' Throws if no photo file exists for n. The file is read into memory, so it is not held
         ' open while ImageA is in use.
-        ImageA = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Application.StartupPath & "\photo\" & n.Text & ".jpg")))
+        ImageA = Image.FromStream(AddPictureToBox(Application.StartupPath & "\photo\" & n.Text & ".jpg"))
         pic2.Image = ImageA
         ' Button6 compares this path with patch3 to decide whether the photo was changed.
         patch2.Text = Application.StartupPath & "\photo\" & n.Text & ".jpg"
